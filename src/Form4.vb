@@ -53,8 +53,8 @@ Public Class Form4
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Dim MySpeech As New SpeechLib.SpVoice
         MySpeech.Speak("Hello - i am - Mi-chael")
-        ' Form12 opens only once the greeting has finished. This form is TopMost, so Form12 can
-        ' appear beneath it.
+        ' Form12 opens only once the greeting has finished. Form12 is TopMost like this form, so it
+        ' opens above it.
         Dim myform2 As New Form12
         myform2.Show()
     End Sub
