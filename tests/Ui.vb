@@ -61,7 +61,7 @@ Public MustInherit Class UiTest
         Dim seen As Form = Nothing
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
-                                       seen = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
+                                       seen = OpenForms(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                        If seen Is Nothing Then Return
                                        timer.Stop()
                                        onShown(seen)
@@ -74,7 +74,7 @@ Public MustInherit Class UiTest
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each form As Form In OpenForms(Of Form)()
             form.Dispose()
         Next
     End Sub
