@@ -55,8 +55,8 @@ Public Class Form4
         MySpeech.Speak("Hello - i am - Mi-chael")
         ' Form12 opens only once the greeting has finished. Form12 is TopMost like this form, so it
         ' opens above it.
-        Dim myform2 As New Form12
-        myform2.Show()
+        Dim form12 As New Form12
+        form12.Show()
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
@@ -65,8 +65,8 @@ Public Class Form4
         MsgBox("Hallo, jetzt rede - - ich!")
         Dim MySpeech As New SpeechLib.SpVoice
         MySpeech.Speak("Hello - i am - Pe-ter")
-        Dim form3 As New Form13
-        form3.Show()
+        Dim form13 As New Form13
+        form13.Show()
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
@@ -85,23 +85,23 @@ Public Class Form4
     End Sub
 
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
-        Dim Form5 As New SpeechLib.SpVoice
-        Form5.Speak("Hello - i am - Mar-kus")
+        Dim MySpeech As New SpeechLib.SpVoice
+        MySpeech.Speak("Hello - i am - Mar-kus")
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
-        Dim form6 As New SpeechLib.SpVoice
-        form6.Speak("Hello - i am - Jen-s")
+        Dim MySpeech As New SpeechLib.SpVoice
+        MySpeech.Speak("Hello - i am - Jen-s")
     End Sub
 
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
-        Dim form7 As New SpeechLib.SpVoice
-        form7.Speak("Hello - i am - Mar-kus")
+        Dim MySpeech As New SpeechLib.SpVoice
+        MySpeech.Speak("Hello - i am - Mar-kus")
     End Sub
 
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
-        Dim form8 As New SpeechLib.SpVoice
-        form8.Speak("Hello - thanks - you")
+        Dim MySpeech As New SpeechLib.SpVoice
+        MySpeech.Speak("Hello - thanks - you")
         ' Form11 opens after the thank-you has been spoken.
         Dim form11 As New Form11
         form11.Show()
